@@ -850,6 +850,253 @@ Namespace IWebCF
         End Sub
     End Class
     
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="IWebRequest", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/CoreService", IsWrapped:=true)>  _
+    Public Class IWebRequest1
+        
+        <System.ServiceModel.MessageHeaderAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/CoreService")>  _
+        Public Header As SVNControlIWebCF.IWebCF.IWebAuthenticationHeader
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="IWebResponseOf_String", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/CoreService", IsWrapped:=true)>  _
+    Public Class IWebResponseOf_String1
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/CoreService", Order:=0)>  _
+        Public Value As String
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="AddFolderRequest", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", IsWrapped:=true)>  _
+    Public Class AddFolderRequest
+        
+        <System.ServiceModel.MessageHeaderAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager")>  _
+        Public Header As SVNControlIWebCF.IWebCF.IWebAuthenticationHeader
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="AddFolderResponse", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", IsWrapped:=true)>  _
+    Public Class AddFolderResponse
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="CopyFileRequest", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", IsWrapped:=true)>  _
+    Public Class CopyFileRequest
+        
+        <System.ServiceModel.MessageHeaderAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager")>  _
+        Public Header As SVNControlIWebCF.IWebCF.IWebAuthenticationHeader
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="IWebResponseOf_String", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", IsWrapped:=true)>  _
+    Public Class IWebResponseOf_String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", Order:=0)>  _
+        Public Value As String
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="FolderIdRequest", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", IsWrapped:=true)>  _
+    Public Class FolderIdRequest
+        
+        <System.ServiceModel.MessageHeaderAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager")>  _
+        Public Header As SVNControlIWebCF.IWebCF.IWebAuthenticationHeader
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", Order:=0)>  _
+        Public FolderId As Integer
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="IWebResponseOf_Boolean", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", IsWrapped:=true)>  _
+    Public Class IWebResponseOf_Boolean
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", Order:=0)>  _
+        Public Value As Boolean
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="IWebResponseOf_ListOf_FileInfoDataContract", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", IsWrapped:=true)>  _
+    Public Class IWebResponseOf_ListOf_FileInfoDataContract
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", Order:=0)>  _
+        Public Value As System.Collections.Generic.List(Of SVNControlIWebCF.IWebCF.FileInfoDataContract)
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="FileIdRequest", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", IsWrapped:=true)>  _
+    Public Class FileIdRequest1
+        
+        <System.ServiceModel.MessageHeaderAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager")>  _
+        Public Header As SVNControlIWebCF.IWebCF.IWebAuthenticationHeader
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", Order:=0)>  _
+        Public FileId As Integer
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="IWebResponseOf_FileInfoDataContract", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", IsWrapped:=true)>  _
+    Public Class IWebResponseOf_FileInfoDataContract
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", Order:=0)>  _
+        Public Value As SVNControlIWebCF.IWebCF.FileInfoDataContract
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="IWebResponseOf_ListOf_FolderInfoDataContract", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", IsWrapped:=true)>  _
+    Public Class IWebResponseOf_ListOf_FolderInfoDataContract
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", Order:=0)>  _
+        Public Value As System.Collections.Generic.List(Of SVNControlIWebCF.IWebCF.FolderInfoDataContract)
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="IWebResponseOf_FolderInfoDataContract", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", IsWrapped:=true)>  _
+    Public Class IWebResponseOf_FolderInfoDataContract
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", Order:=0)>  _
+        Public Value As SVNControlIWebCF.IWebCF.FolderInfoDataContract
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="IWebRequest", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", IsWrapped:=true)>  _
+    Public Class IWebRequest
+        
+        <System.ServiceModel.MessageHeaderAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager")>  _
+        Public Header As SVNControlIWebCF.IWebCF.IWebAuthenticationHeader
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="IWebResponseOf_Int64", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", IsWrapped:=true)>  _
+    Public Class IWebResponseOf_Int64
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", Order:=0)>  _
+        Public Value As Long
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="IWebRequestOf_Boolean", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", IsWrapped:=true)>  _
+    Public Class IWebRequestOf_Boolean
+        
+        <System.ServiceModel.MessageHeaderAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager")>  _
+        Public Header As SVNControlIWebCF.IWebCF.IWebAuthenticationHeader
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", Order:=0)>  _
+        Public Parameter1 As Boolean
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="IWebRequestOf_String", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", IsWrapped:=true)>  _
+    Public Class IWebRequestOf_String
+        
+        <System.ServiceModel.MessageHeaderAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager")>  _
+        Public Header As SVNControlIWebCF.IWebCF.IWebAuthenticationHeader
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebFileManager", Order:=0)>  _
+        Public Parameter1 As String
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="UploadFileResponse", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebFileTransferManager", IsWrapped:=true)>  _
+    Public Class UploadFileResponse
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="IWebRequestOf_String", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebUserManager", IsWrapped:=true)>  _
+    Public Class IWebRequestOf_String1
+        
+        <System.ServiceModel.MessageHeaderAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebUserManager")>  _
+        Public Header As SVNControlIWebCF.IWebCF.IWebAuthenticationHeader
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebUserManager", Order:=0)>  _
+        Public Parameter1 As String
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="IWebResponseOf_UserInfoDataContract", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebUserManager", IsWrapped:=true)>  _
+    Public Class IWebResponseOf_UserInfoDataContract
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebUserManager", Order:=0)>  _
+        Public Value As SVNControlIWebCF.IWebCF.UserInfoDataContract
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="CreateUserRequest", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebUserManager", IsWrapped:=true)>  _
+    Public Class CreateUserRequest
+        
+        <System.ServiceModel.MessageHeaderAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebUserManager")>  _
+        Public Header As SVNControlIWebCF.IWebCF.IWebAuthenticationHeader
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebUserManager", Order:=0)>  _
+        Public DisplayName As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebUserManager", Order:=1)>  _
+        Public Email As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebUserManager", Order:=2)>  _
+        Public FirstName As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebUserManager", Order:=3)>  _
+        Public LastName As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebUserManager", Order:=4)>  _
+        Public Password As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebUserManager", Order:=5)>  _
+        Public Username As String
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="IWebResponseOf_String", WrapperNamespace:="http://webservices.DotNetNuke.com/2007/12/IWebUserManager", IsWrapped:=true)>  _
+    Public Class IWebResponseOf_String2
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://webservices.DotNetNuke.com/2007/12/IWebUserManager", Order:=0)>  _
+        Public Value As String
+    End Class
+    
     ''' <summary>
     ''' A WCF client for the file transfer service. After a failed call the channel can be left
     ''' Faulted and unusable, so a new client is needed. A faulted client should be aborted, since
