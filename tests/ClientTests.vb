@@ -25,7 +25,7 @@ Public Class ClientTests
             files.UploadFile(site.Header(), second, "two.txt", 7)
             Assert.Equal(first, files.DownloadFile(site.Header(), 1))
             Assert.Equal(second, files.DownloadFile(site.Header(), 2))
-            Assert.Throws(Of FaultException)(Sub() files.UploadFile(site.Header(), first, "three.bin", 8))
+            Assert.Contains("no folder 8", Assert.ThrowsAny(Of FaultException)(Sub() files.UploadFile(site.Header(), first, "three.bin", 8)).Message)
         End Using
     End Sub
 End Class

@@ -35,7 +35,8 @@ Public Class MainFormTests
     Public Sub AWrongPasswordMakesTheCallFail()
         Using site As New TestSite(Tuple.Create(11, "file:///nowhere/a", "/tmp/a"))
             Using form As MainForm = OpenForm(site, "wrong")
-                Assert.Throws(Of FaultException)(Sub() form.btnGetSVNControlConfigs.PerformClick())
+                Dim fault As FaultException = Assert.ThrowsAny(Of FaultException)(Sub() form.btnGetSVNControlConfigs.PerformClick())
+                Assert.Contains("no user host with that password", fault.Message)
                 Assert.Equal(0, form.DataGridView1.Rows.Count)
             End Using
         End Using

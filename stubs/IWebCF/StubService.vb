@@ -1,6 +1,7 @@
 ' The stand-in's service: IWebSVNControl, IWebUserManager and IWebFileTransferManager over the data
-' file. Every call checks its sign-in header against the users of the header's portal.
-<ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single)>
+' file. Every call checks its sign-in header against the users of the header's portal. Faults carry
+' their message to the caller.
+<ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, IncludeExceptionDetailInFaults:=True)>
 Public Class StubService
     Implements IWebSVNControl, IWebUserManager, IWebFileTransferManager
 
