@@ -24,8 +24,8 @@ Public Class TestSite
         host = IWebCFStub.StubService.Start(Address, dataFile, IO.Path.Combine(Folder, "files"))
     End Sub
 
-    Public Function Header(Optional ByVal password As String = "secret") As IWebAuthenticationHeader
-        Return New IWebAuthenticationHeader With {.PortalID = 0, .Username = "host", .Password = password, .Encrypted = "False"}
+    Public Function Header() As IWebAuthenticationHeader
+        Return New IWebAuthenticationHeader With {.PortalID = 0, .Username = "host", .Password = "secret", .Encrypted = "False"}
     End Function
 
     Public Function Endpoint(ByVal contract As String) As EndpointAddress

@@ -32,7 +32,6 @@ Public Class StubService
 
     ' Returns the header's portal, where its user name and password match a user of that portal.
     Private Function SignIn(ByVal header As IWebAuthenticationHeader) As XElement
-        If header Is Nothing Then Throw New FaultException("The call carries no IWebAuthenticationHeader.")
         If header.Encrypted = "True" Then Throw New FaultException("This stand-in takes plain passwords only: it holds no site key to decrypt them.")
         Dim portal As XElement = data.Elements("portal").FirstOrDefault(Function(p) CInt(p.@id) = header.PortalID)
         If portal Is Nothing OrElse Not portal.Elements("user").Any(Function(u) u.@username = header.Username AndAlso u.@password = header.Password) Then
