@@ -9,6 +9,9 @@ Namespace My
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Public Sub New()
             MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            'Under Mono, a synchronous WCF call made on the window's thread stalls at times until its time-out
+            'while that thread has a WindowsFormsSynchronizationContext: install none, before the first control.
+            Global.System.Windows.Forms.WindowsFormsSynchronizationContext.AutoInstall = false
             Me.IsSingleInstance = false
             Me.EnableVisualStyles = true
             Me.SaveMySettingsOnExit = true
