@@ -49,7 +49,7 @@ Public Class MainForm
 
         Dim result As List(Of String)
         For Each dgvr As DataGridViewRow In DataGridView1.Rows
-            If dgvr.Cells("Update").Value > 0 Then
+            If CBool(dgvr.Cells("Update").Value) Then
                 ' Casting DataBoundItem assumes the grid is still bound to the list loaded by
                 ' btnGetSVNControlConfigs_Click.
                 moduleRequest.TabModuleId = CType(dgvr.DataBoundItem, SVNConfigInstance).TabModuleId
@@ -70,7 +70,7 @@ Public Class MainForm
             ' The grid is read-only, so this handler toggles the Update cell. A header click gives
             ' RowIndex -1, and the Catch absorbs the resulting exception.
             Dim dgvc As DataGridViewCell = CType(DataGridView1.Rows(e.RowIndex).Cells(0), DataGridViewCell)
-            dgvc.Value = dgvc.Value ^ True
+            dgvc.Value = Not CBool(dgvc.Value)
         Catch ex As Exception
 
         End Try

@@ -49,13 +49,13 @@ Public Class MainFormTests
                 form.btnGetSVNControlConfigs.PerformClick()
                 Dim cell As DataGridViewCell = form.DataGridView1.Rows(0).Cells("Update")
                 ClickCell(form, 0, 0)
-                Assert.True(cell.Value > 0)
+                Assert.Equal(Of Object)(True, cell.Value)
                 ' Mono's grid raises no CellClick for a header, so the handler gets the header's RowIndex directly.
                 GetType(MainForm).GetMethod("DataGridView1_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
                     .Invoke(form, {form.DataGridView1, New DataGridViewCellEventArgs(0, -1)})
-                Assert.True(cell.Value > 0)
+                Assert.Equal(Of Object)(True, cell.Value)
                 ClickCell(form, 0, 0)
-                Assert.False(cell.Value > 0)
+                Assert.Equal(Of Object)(False, cell.Value)
             End Using
         End Using
     End Sub
