@@ -8,14 +8,20 @@ Public Class MainForm
         ToolStripProgressBar1.Value = 50
 
         Dim webSvn As WebSVNControlClient = GetWCFClient()
-        Dim header As IWebAuthenticationHeader = GetWCFClientHeader()
+        Try
+            Dim header As IWebAuthenticationHeader = GetWCFClientHeader()
 
-        Dim configs As List(Of SVNConfigInstance) = webSvn.GetSVNModuleConfigs(header)
+            Dim configs As List(Of SVNConfigInstance) = webSvn.GetSVNModuleConfigs(header)
+            webSvn.Close()
 
-        ' Only the designer columns are shown, matched by DataPropertyName; Update and Result have
-        ' none, so they stay unbound for ticks and results.
-        DataGridView1.AutoGenerateColumns = False
-        DataGridView1.DataSource = configs
+            ' Only the designer columns are shown, matched by DataPropertyName; Update and Result have
+            ' none, so they stay unbound for ticks and results.
+            DataGridView1.AutoGenerateColumns = False
+            DataGridView1.DataSource = configs
+        Catch
+            webSvn.Abort()
+            Throw
+        End Try
 
         ToolStripProgressBar1.Value = 100
     End Sub
@@ -42,25 +48,31 @@ Public Class MainForm
         ToolStripProgressBar1.Value = 50
 
         Dim webSvn As WebSVNControlClient = GetWCFClient()
-        Dim header As IWebAuthenticationHeader = GetWCFClientHeader()
+        Try
+            Dim header As IWebAuthenticationHeader = GetWCFClientHeader()
 
-        Dim moduleRequest As SVNModuleUpdateRequest = New SVNModuleUpdateRequest
-        moduleRequest.Header = header
+            Dim moduleRequest As SVNModuleUpdateRequest = New SVNModuleUpdateRequest
+            moduleRequest.Header = header
 
-        Dim result As List(Of String)
-        For Each dgvr As DataGridViewRow In DataGridView1.Rows
-            If CBool(dgvr.Cells("Update").Value) Then
-                ' Casting DataBoundItem assumes the grid is still bound to the list loaded by
-                ' btnGetSVNControlConfigs_Click.
-                moduleRequest.TabModuleId = CType(dgvr.DataBoundItem, SVNConfigInstance).TabModuleId
-                result = webSvn.RequestSVNModuleUpdate(header, moduleRequest.TabModuleId)
-                ' Only the first returned string is shown; an empty list leaves the Result cell
-                ' unchanged.
-                If result.Count > 0 Then
-                    dgvr.Cells("Result").Value = result.Item(0)
+            Dim result As List(Of String)
+            For Each dgvr As DataGridViewRow In DataGridView1.Rows
+                If CBool(dgvr.Cells("Update").Value) Then
+                    ' Casting DataBoundItem assumes the grid is still bound to the list loaded by
+                    ' btnGetSVNControlConfigs_Click.
+                    moduleRequest.TabModuleId = CType(dgvr.DataBoundItem, SVNConfigInstance).TabModuleId
+                    result = webSvn.RequestSVNModuleUpdate(header, moduleRequest.TabModuleId)
+                    ' Only the first returned string is shown; an empty list leaves the Result cell
+                    ' unchanged.
+                    If result.Count > 0 Then
+                        dgvr.Cells("Result").Value = result.Item(0)
+                    End If
                 End If
-            End If
-        Next
+            Next
+            webSvn.Close()
+        Catch
+            webSvn.Abort()
+            Throw
+        End Try
 
         ToolStripProgressBar1.Value = 100
     End Sub
