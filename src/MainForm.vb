@@ -51,16 +51,12 @@ Public Class MainForm
         Try
             Dim header As IWebAuthenticationHeader = GetWCFClientHeader()
 
-            Dim moduleRequest As SVNModuleUpdateRequest = New SVNModuleUpdateRequest
-            moduleRequest.Header = header
-
             Dim result As List(Of String)
             For Each dgvr As DataGridViewRow In DataGridView1.Rows
                 If CBool(dgvr.Cells("Update").Value) Then
                     ' Casting DataBoundItem assumes the grid is still bound to the list loaded by
                     ' btnGetSVNControlConfigs_Click.
-                    moduleRequest.TabModuleId = CType(dgvr.DataBoundItem, SVNConfigInstance).TabModuleId
-                    result = webSvn.RequestSVNModuleUpdate(header, moduleRequest.TabModuleId)
+                    result = webSvn.RequestSVNModuleUpdate(header, CType(dgvr.DataBoundItem, SVNConfigInstance).TabModuleId)
                     ' Only the first returned string is shown; an empty list leaves the Result cell
                     ' unchanged.
                     If result.Count > 0 Then
