@@ -77,7 +77,7 @@ Public Class MainForm
         Try
             ' The grid is read-only, so this handler toggles the Update cell. A header click gives
             ' RowIndex -1, and the Catch absorbs the resulting exception.
-            Dim dgvc As DataGridViewCell = CType(DataGridView1.Rows(e.RowIndex).Cells(0), DataGridViewCell)
+            Dim dgvc As DataGridViewCell = DataGridView1.Rows(e.RowIndex).Cells("Update")
             dgvc.Value = Not CBool(dgvc.Value)
         Catch ex As Exception
 
